@@ -69,54 +69,63 @@ Public Class MenuTests
     End Sub
 
     ''' <summary>
-    ''' Puts one picture of each kind into the Pics folder beside the running executable, named so that
-    ''' path order (bmp, jpg, png) differs from the order the kinds are listed in; each is told by its width.
+    ''' Runs a Tactics test with the Pics folder beside the running executable (Application.StartupPath, as the
+    ''' screen reads it), and removes the folder afterwards if the test made it.
     ''' </summary>
-    <Fact>
-    Public Sub TacticsStepsThroughThePicturesInPathOrder()
+    Private Shared Sub InPicsFolder(test As Action(Of String))
         Dim pics = Path.Combine(Application.StartupPath, "Pics")
         Dim madeFolder = Not Directory.Exists(pics)
-        Dim files = {"1.bmp", "2.jpg", "3.png"}.Select(Function(name) Path.Combine(pics, name)).ToArray()
-        Dim formats = {ImageFormat.Bmp, ImageFormat.Jpeg, ImageFormat.Png}
         Directory.CreateDirectory(pics)
         Try
-            For i = 0 To 2
-                Using picture As New Bitmap(10 * (i + 1), 10)
-                    picture.Save(files(i), formats(i))
-                End Using
-            Next
-            Dim screen = Open(Of Tactics)("Tactics/Strategies")
-            Dim shown = CType(screen.Controls("PictureBox1"), PictureBox)
-            Dim previous = screen.Controls("Button1"), following = screen.Controls("Button2")
-            Assert.Equal({10, False, True}, {shown.Image.Width, previous.Enabled, following.Enabled})
-            Press(screen, "Next")
-            Assert.Equal({20, True, True}, {shown.Image.Width, previous.Enabled, following.Enabled})
-            Press(screen, "Next")
-            Assert.Equal({30, True, False}, {shown.Image.Width, previous.Enabled, following.Enabled})
-            Press(screen, "Previous")
-            Press(screen, "Previous")
-            Assert.Equal({10, False, True}, {shown.Image.Width, previous.Enabled, following.Enabled})
+            test(pics)
         Finally
-            Dispose()
-            For Each file In files
-                System.IO.File.Delete(file)
-            Next
             If madeFolder Then Directory.Delete(pics)
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Puts one picture of each kind into the Pics folder, named so that path order (bmp, jpg, png)
+    ''' differs from the order the kinds are listed in; each is told by its width.
+    ''' </summary>
+    <Fact>
+    Public Sub TacticsStepsThroughThePicturesInPathOrder()
+        InPicsFolder(
+            Sub(pics)
+                Dim files = {"1.bmp", "2.jpg", "3.png"}.Select(Function(name) Path.Combine(pics, name)).ToArray()
+                Dim formats = {ImageFormat.Bmp, ImageFormat.Jpeg, ImageFormat.Png}
+                Try
+                    For i = 0 To 2
+                        Using picture As New Bitmap(10 * (i + 1), 10)
+                            picture.Save(files(i), formats(i))
+                        End Using
+                    Next
+                    Dim screen = Open(Of Tactics)("Tactics/Strategies")
+                    Dim shown = CType(screen.Controls("PictureBox1"), PictureBox)
+                    Dim previous = screen.Controls("Button1"), following = screen.Controls("Button2")
+                    Assert.Equal({10, False, True}, {shown.Image.Width, previous.Enabled, following.Enabled})
+                    Press(screen, "Next")
+                    Assert.Equal({20, True, True}, {shown.Image.Width, previous.Enabled, following.Enabled})
+                    Press(screen, "Next")
+                    Assert.Equal({30, True, False}, {shown.Image.Width, previous.Enabled, following.Enabled})
+                    Press(screen, "Previous")
+                    Press(screen, "Previous")
+                    Assert.Equal({10, False, True}, {shown.Image.Width, previous.Enabled, following.Enabled})
+                Finally
+                    For Each picturePath In files
+                        File.Delete(picturePath)
+                    Next
+                End Try
+            End Sub)
+    End Sub
+
     <Fact>
     Public Sub TacticsWithAnEmptyPicsFolderShowsNothingAndBothButtonsOff()
-        Dim pics = Path.Combine(Application.StartupPath, "Pics")
-        Dim madeFolder = Not Directory.Exists(pics)
-        Directory.CreateDirectory(pics)
-        Try
-            Dim screen = Open(Of Tactics)("Tactics/Strategies")
-            Assert.Null(CType(screen.Controls("PictureBox1"), PictureBox).Image)
-            Assert.False(screen.Controls("Button1").Enabled)
-            Assert.False(screen.Controls("Button2").Enabled)
-        Finally
-            If madeFolder Then Directory.Delete(pics)
-        End Try
+        InPicsFolder(
+            Sub(pics)
+                Dim screen = Open(Of Tactics)("Tactics/Strategies")
+                Assert.Null(CType(screen.Controls("PictureBox1"), PictureBox).Image)
+                Assert.False(screen.Controls("Button1").Enabled)
+                Assert.False(screen.Controls("Button2").Enabled)
+            End Sub)
     End Sub
 End Class
