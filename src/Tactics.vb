@@ -50,7 +50,9 @@ Public Class Tactics
     End Sub
 
     Private Sub ListBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox2.SelectedIndexChanged
+        Dim shownImage = PictureBox1.Image
         PictureBox1.Image = Image.FromFile(ListBox2.Text)
+        If shownImage IsNot Nothing Then shownImage.Dispose()
     End Sub
 
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
